@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class AssessmentTests
     Inherits ProgramTest
 
@@ -124,31 +122,20 @@ Public Class AssessmentTests
 
     <Fact>
     Public Sub AppEndSavesAndRecordsOnlyOnYes()
-        Dim failure As Exception = Nothing
-        ' Application.Exit ends the message loops of its thread, so AppEnd runs on a thread of its own.
-        Dim run = New Threading.Thread(
-            Sub()
-                Try
-                    Dim file = SaveAs("さくら")
-                    HoujinTEL = "03-1111-2222"
-                    Using New Answer(DialogResult.No)
-                        AppEnd()
-                    End Using
-                    Assert.DoesNotContain("[法人TEL]03-1111-2222", IO.File.ReadAllLines(file))
-                    Assert.Equal("", MRegKeyLoad("継続ファイル"))
-                    Using New Answer(DialogResult.Yes)
-                        AppEnd()
-                    End Using
-                    Assert.Contains("[法人TEL]03-1111-2222", IO.File.ReadAllLines(file))
-                    Assert.Equal(file, MRegKeyLoad("継続ファイル"))
-                Catch ex As Exception
-                    failure = ex
-                End Try
-            End Sub)
-        run.SetApartmentState(Threading.ApartmentState.STA)
-        run.Start()
-        run.Join()
-        If failure IsNot Nothing Then Throw failure
+        Dim file = SaveAs("さくら")
+        HoujinTEL = "03-1111-2222"
+        Using New Answer(DialogResult.No)
+            AppEnd()
+        End Using
+        Assert.DoesNotContain("[法人TEL]03-1111-2222", IO.File.ReadAllLines(file))
+        Assert.Equal("", MRegKeyLoad("継続ファイル"))
+        Using New Answer(DialogResult.Yes)
+            AppEnd()
+        End Using
+        ' Application.Exit leaves a quit message queued; taken off here, it ends no later dialog.
+        Application.DoEvents()
+        Assert.Contains("[法人TEL]03-1111-2222", IO.File.ReadAllLines(file))
+        Assert.Equal(file, MRegKeyLoad("継続ファイル"))
     End Sub
 
     <Fact>

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Microsoft.Win32
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -10,16 +7,16 @@ Imports Microsoft.Win32
 Public MustInherit Class ProgramTest
     Implements IDisposable
 
-    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "npo-" & Guid.NewGuid().ToString("N"))
+    Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "npo-" & Guid.NewGuid().ToString("N"))
 
     Protected Sub New()
         MDirectory = Folder
         MdataDirectory = Folder & "/data"
         For Each d In {"data", "picture", "work"}
-            Directory.CreateDirectory(Folder & "/" & d)
+            IO.Directory.CreateDirectory(Folder & "/" & d)
         Next
         MRegkey = "Software\ManagementC.Tests"
-        Registry.CurrentUser.DeleteSubKeyTree(MRegkey, False)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(MRegkey, False)
         ManagementCDataClear()
         管理モード = ""
         DataDisp = False
@@ -47,9 +44,9 @@ Public MustInherit Class ProgramTest
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
-        Registry.CurrentUser.DeleteSubKeyTree(MRegkey, False)
-        Directory.SetCurrentDirectory(Path.GetTempPath())
-        Directory.Delete(Folder, True)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(MRegkey, False)
+        IO.Directory.SetCurrentDirectory(IO.Path.GetTempPath())
+        IO.Directory.Delete(Folder, True)
     End Sub
 End Class
 
