@@ -170,7 +170,7 @@ Module Module2
             Else
                 ' Line breaks become "#" so that each field stays on one line. A "#" typed by the
                 ' user comes back as a line break after loading.
-                St = HoujinShimei.Replace(vbCrLf, "#")
+                St = HoujinShimei.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[法人使命]" & St)
             End If
             sw.WriteLine("[法人使命評価]" & HoujinShimeiHiyouka.ToString)
@@ -190,14 +190,14 @@ Module Module2
             If HoujinMokuteki = "" Then
                 sw.WriteLine("[法人目的]")
             Else
-                St = HoujinMokuteki.Replace(vbCrLf, "#")
+                St = HoujinMokuteki.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[法人目的]" & St)
             End If
             '定款目的
             If TeikanMokuteki = "" Then
                 sw.WriteLine("[定款目的]")
             Else
-                St = TeikanMokuteki.Replace(vbCrLf, "#")
+                St = TeikanMokuteki.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[定款目的]" & St)
             End If
             sw.WriteLine("[法人目的評価]" & MokutekiHiyouka.ToString)
@@ -213,14 +213,14 @@ Module Module2
             If 活動種類s = "" Then
                 sw.WriteLine("[活動種類]")
             Else
-                St = 活動種類s.Replace(vbCrLf, "#")
+                St = 活動種類s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[活動種類]" & St)
             End If
             '実施事業
             If 実施事業s = "" Then
                 sw.WriteLine("[実施事業]")
             Else
-                St = 実施事業s.Replace(vbCrLf, "#")
+                St = 実施事業s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[実施事業]" & St)
             End If
             sw.WriteLine("[事業組立評価点]" & 事業組立評価点i.ToString)
@@ -236,7 +236,7 @@ Module Module2
             If 組織構成s = "" Then
                 sw.WriteLine("[組織構成]")
             Else
-                St = 組織構成s.Replace(vbCrLf, "#")
+                St = 組織構成s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[組織構成]" & St)
             End If
             sw.WriteLine("[組織構成評価点]" & 組織構成評価点i.ToString)
@@ -251,7 +251,7 @@ Module Module2
             If 組織組立s = "" Then
                 sw.WriteLine("[組織組立]")
             Else
-                St = 組織組立s.Replace(vbCrLf, "#")
+                St = 組織組立s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[組織組立]" & St)
             End If
             ' In this section the self-assessment comes before the list and 組織組立評価点 comes last.
@@ -269,7 +269,7 @@ Module Module2
             If マネジメントs = "" Then
                 sw.WriteLine("[マネジメント]")
             Else
-                St = マネジメントs.Replace(vbCrLf, "#")
+                St = マネジメントs.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[マネジメント]" & St)
             End If
             sw.WriteLine("[マネジメント評価点]" & マネジメント評価点i.ToString)
@@ -284,7 +284,7 @@ Module Module2
             If ロジックモデルs = "" Then
                 sw.WriteLine("[ロジックモデル]")
             Else
-                St = ロジックモデルs.Replace(vbCrLf, "#")
+                St = ロジックモデルs.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[ロジックモデル]" & St)
             End If
             sw.WriteLine("[ロジックモデル評価点]" & ロジックモデル評価点i.ToString)
@@ -299,7 +299,7 @@ Module Module2
             If ビジネスモデルs = "" Then
                 sw.WriteLine("[ビジネスモデル]")
             Else
-                St = ビジネスモデルs.Replace(vbCrLf, "#")
+                St = ビジネスモデルs.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[ビジネスモデル]" & St)
             End If
             sw.WriteLine("[ビジネスモデル評価点]" & ビジネスモデル評価点i.ToString)
@@ -314,7 +314,7 @@ Module Module2
             If 監査情報s = "" Then
                 sw.WriteLine("[監査情報]")
             Else
-                St = 監査情報s.Replace(vbCrLf, "#")
+                St = 監査情報s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[監査情報]" & St)
             End If
             sw.WriteLine("[監査情報評価点]" & 監査情報評価点i.ToString)
@@ -329,7 +329,7 @@ Module Module2
             If 改善改革s = "" Then
                 sw.WriteLine("[改善改革]")
             Else
-                St = 改善改革s.Replace(vbCrLf, "#")
+                St = 改善改革s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[改善改革]" & St)
             End If
             sw.WriteLine("[改善改革評価点]" & 改善改革評価点i.ToString)
@@ -344,7 +344,7 @@ Module Module2
             If 内部外部評価s = "" Then
                 sw.WriteLine("[内部外部評価]")
             Else
-                St = 内部外部評価s.Replace(vbCrLf, "#")
+                St = 内部外部評価s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[内部外部評価]" & St)
             End If
             sw.WriteLine("[内部外部評価点]" & 内部外部評価点i.ToString)
@@ -359,7 +359,7 @@ Module Module2
             If 評価s = "" Then
                 sw.WriteLine("[評価]")
             Else
-                St = 評価s.Replace(vbCrLf, "#")
+                St = 評価s.Replace(vbCrLf, "#").Replace(vbLf, "#")
                 sw.WriteLine("[評価]" & St)
             End If
             sw.WriteLine("[評価点]" & 評価点i.ToString)

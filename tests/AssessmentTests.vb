@@ -99,6 +99,8 @@ Public Class AssessmentTests
             n += 1
             If f.FieldType Is GetType(String) Then
                 f.SetValue(Nothing, f.Name & If(corporate.Contains(f.Name), "", vbCrLf & "二行目"))
+                ' Mono's text box gives a line break as vbLf alone; it comes back as vbCrLf.
+                If f.Name = "評価s" Then f.SetValue(Nothing, f.Name & vbLf & "二行目")
             ElseIf f.FieldType Is GetType(Integer) Then
                 f.SetValue(Nothing, n)
             Else
@@ -108,7 +110,7 @@ Public Class AssessmentTests
                 Next
                 f.SetValue(Nothing, list.Clone())
             End If
-            expected(f.Name) = f.GetValue(Nothing)
+            expected(f.Name) = If(f.Name = "評価s", f.Name & vbCrLf & "二行目", f.GetValue(Nothing))
         Next
         MHyoukaFName = Folder & "/data/all.data"
         ManagementCDataSave()
