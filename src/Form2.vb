@@ -109,15 +109,20 @@ Public Class Form2
             MessageBox.Show("法人名、担当者名を登録してください。")
             Return
         End If
+        ' The name becomes the file name, so it may hold no character that a file name refuses.
+        If HoujinName.IndexOfAny("\/:*?""<>|".ToCharArray()) >= 0 Then
+            MessageBox.Show("法人名に次の文字は使えません。" + vbCrLf + "\ / : * ? "" < > |")
+            Return
+        End If
         Select Case MDirectoryFg
             Case "新規作成"
                 MHyoukaFName = MdataDirectory + "/" + HoujinName + ".data"
                 ToolStripStatusLabel1.Text = ""
                 ToolStripStatusLabel1.Text = "新規保存ファイル名　" + MHyoukaFName
                 Dim writer As System.IO.StreamWriter
-                ' CreateText empties any existing file of the same name. The file already exists
-                ' even if Cancel is chosen below.
-                writer = System.IO.File.CreateText(MHyoukaFName)
+                ' AppendText keeps any existing file of the same name as it is until OK is chosen
+                ' below. The file already exists even if Cancel is chosen.
+                writer = System.IO.File.AppendText(MHyoukaFName)
                 writer.Close()
                 MHFName = MHyoukaFName
             Case "継続作成"

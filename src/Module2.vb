@@ -44,7 +44,7 @@ Module Module2
     Public Function MailInChck(ByVal TM As String) As String
         Dim Rt As String = "No"
         '正しい？
-        If System.Text.RegularExpressions.Regex.IsMatch(TM, "^[A-Z0-9._%+-]+@[A-Z0-9.-]+\.[A-Z]{2,4}$", System.Text.RegularExpressions.RegexOptions.IgnoreCase) Then
+        If System.Text.RegularExpressions.Regex.IsMatch(TM, "^[A-Z0-9._%+-]+@[A-Z0-9.-]+\.[A-Z]{2,}$", System.Text.RegularExpressions.RegexOptions.IgnoreCase) Then
             '正しい
             Dim Ta As String = "Ok"
             Rt = Ta
@@ -117,11 +117,11 @@ Module Module2
         Dim Ret As DialogResult
         Ret = MessageBox.Show(MHyoukaFName & vbCrLf & "終了しますか？", "確認", MessageBoxButtons.YesNo)
         If Ret = DialogResult.Yes Then
-            ' Application.Exit returns to the caller. With an empty name the save below still
-            ' runs, shows its "file name unknown" message and writes nothing. MRegKeySet then
-            ' skips the empty name.
+            ' Application.Exit returns to the caller, so with an empty name the routine ends here
+            ' and nothing is saved or recorded.
             If MHyoukaFName = "" Then
                 Application.Exit()
+                Exit Sub
             End If
             ' The save runs before the name is recorded, so the recorded name points at the file
             ' just written.
@@ -488,6 +488,7 @@ Module Module2
             Form6.Close()
         End If
         Form6.Label1.Text = MHFName
+        Dim sr As System.IO.StreamReader = Nothing
         Try
             ' A missing file only gives a notice here. Opening it below then throws, so the catch
             ' block shows a second message and nothing is loaded.
@@ -495,7 +496,7 @@ Module Module2
                 System.Windows.Forms.MessageBox.Show("ファイルが見つかりません。" & vbCrLf & MHFName, "通知")
             End If
             ' Read as UTF-8 to match the writer's default encoding.
-            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(MHFName, System.Text.Encoding.UTF8)
+            sr = New System.IO.StreamReader(MHFName, System.Text.Encoding.UTF8)
             Dim str As String = sr.ReadLine()
             Form6.ListBox2.Items.Clear()
             ' VB treats "" as equal to Nothing here, so an empty line stops reading just like end
@@ -1152,6 +1153,8 @@ Module Module2
             End While
             sr.Close()
         Catch ex As Exception
+            ' A field that fails to parse ends the load here; the file is closed all the same.
+            If sr IsNot Nothing Then sr.Close()
             MessageBox.Show(ex.Message, "Err:DataLoad")
         End Try
     End Sub

@@ -3,15 +3,21 @@ Public Class AssessmentTests
 
     <Fact>
     Public Sub NewAssessmentIsSavedRecordedAndListed()
+        Dim file = SaveAs("さくら")
+        Dim earlier = IO.File.ReadAllText(file)
         Forms.Form1.Show()
         Forms.Form1.Button1.PerformClick()
         Forms.Form2.TextBox1.Text = "さくら"
         Forms.Form2.TextBox4.Text = "山田"
         Forms.Form2.TextBox6.Text = "03-1234-5678"
+        ' Cancel leaves the earlier file of the same name as it was.
+        Using New Answer(DialogResult.Cancel)
+            Forms.Form2.Button1.PerformClick()
+        End Using
+        Assert.Equal(earlier, IO.File.ReadAllText(file))
         Using New Answer(DialogResult.OK)
             Forms.Form2.Button1.PerformClick()
         End Using
-        Dim file = MdataDirectory & "/さくら.data"
         Assert.Contains("[法人TEL]03-1234-5678", IO.File.ReadAllLines(file))
         Assert.Equal(file, MRegKeyLoad("継続ファイル"))
         Assert.Equal({file}, Forms.Form1.ListBox1.Items.Cast(Of String)())
