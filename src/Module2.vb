@@ -46,8 +46,7 @@ Module Module2
         '正しい？
         If System.Text.RegularExpressions.Regex.IsMatch(TM, "^[A-Z0-9._%+-]+@[A-Z0-9.-]+\.[A-Z]{2,}$", System.Text.RegularExpressions.RegexOptions.IgnoreCase) Then
             '正しい
-            Dim Ta As String = "Ok"
-            Rt = Ta
+            Rt = "Ok"
         Else
             '正しくない
         End If
@@ -136,19 +135,13 @@ Module Module2
     ''' </summary>
     Public Sub ManagementCDataSave()
         Try
-            Dim Hdir As String
-            Hdir = MHyoukaFName
             If MHyoukaFName = "" Then
-                MessageBox.Show("ファイル名が不明です。", "エラー")
-                Exit Sub
-            End If
-            If Hdir = "" Then
                 MessageBox.Show("ファイル名が不明です。", "エラー")
                 Exit Sub
             End If
             '＋＋＋＋＋保存＋＋＋＋＋＋＋
             '戦略性を採点表として表示するファイル
-            Dim sw = New System.IO.StreamWriter(Hdir)
+            Dim sw = New System.IO.StreamWriter(MHyoukaFName)
             ' Dash lines contain no "]", so the loader skips them. The headings shown after
             ' loading are produced by the loader itself.
             sw.WriteLine("--法人--------------------------------------------------------")
@@ -181,7 +174,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & Mhyouka(i) & ","
             Next
-            sw.WriteLine("[法人使命リスト]" & Smono.ToString)
+            sw.WriteLine("[法人使命リスト]" & Smono)
             ' The self-assessment closes each section. The loader adds the next section's heading
             ' after it, so each section's last tag must stay last.
             sw.WriteLine("[使命自己評価]" & ShimeiJikoHiyouka.ToString)
@@ -205,7 +198,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & Mokuteki(i) & ","
             Next
-            sw.WriteLine("[法人目的評価リスト]" & Smono.ToString)
+            sw.WriteLine("[法人目的評価リスト]" & Smono)
             sw.WriteLine("[目的自己評価]" & MokutekiJikoHiyouka.ToString)
             '事業組立（戦略性組立）
             sw.WriteLine("--３．事業組立--------------------------------------------------------")
@@ -228,7 +221,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 事業組立評価(i) & ","
             Next
-            sw.WriteLine("[事業組立評価リスト]" & Smono.ToString)
+            sw.WriteLine("[事業組立評価リスト]" & Smono)
             sw.WriteLine("[事業組立自己評価点]" & 事業組立自己評価点i.ToString)
             '組織
             sw.WriteLine("--４．組織--------------------------------------------------------")
@@ -244,7 +237,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 組織構成(i) & ","
             Next
-            sw.WriteLine("[組織構成評価リスト]" & Smono.ToString)
+            sw.WriteLine("[組織構成評価リスト]" & Smono)
             sw.WriteLine("[組織構成自己評価点]" & 組織構成自己評価点i.ToString)
             '組織組立
             sw.WriteLine("--５．組織組立--------------------------------------------------------")
@@ -261,7 +254,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 組織組立(i) & ","
             Next
-            sw.WriteLine("[組織組立評価リスト]" & Smono.ToString)
+            sw.WriteLine("[組織組立評価リスト]" & Smono)
             ' This must remain the last tag of section 5, for the reason given above.
             sw.WriteLine("[組織組立評価点]" & 組織組立評価点i.ToString)
             'マネジメント
@@ -277,7 +270,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & マネジメント(i) & ","
             Next
-            sw.WriteLine("[マネジメント評価リスト]" & Smono.ToString)
+            sw.WriteLine("[マネジメント評価リスト]" & Smono)
             sw.WriteLine("[マネジメント自己評価点]" & マネジメント自己評価点i.ToString)
             'ロジックモデル
             sw.WriteLine("--７．ロジックモデル--------------------------------------------------------")
@@ -292,7 +285,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & ロジックモデル(i) & ","
             Next
-            sw.WriteLine("[ロジックモデル評価リスト]" & Smono.ToString)
+            sw.WriteLine("[ロジックモデル評価リスト]" & Smono)
             sw.WriteLine("[ロジックモデル自己評価点]" & ロジックモデル自己評価点i.ToString)
             'ビジネスモデル
             sw.WriteLine("--８．ビジネスモデル--------------------------------------------------------")
@@ -307,7 +300,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & ビジネスモデル(i) & ","
             Next
-            sw.WriteLine("[ビジネスモデル評価リスト]" & Smono.ToString)
+            sw.WriteLine("[ビジネスモデル評価リスト]" & Smono)
             sw.WriteLine("[ビジネスモデル自己評価点]" & ビジネスモデル自己評価点i.ToString)
             '監査情報
             sw.WriteLine("--９．監査・情報--------------------------------------------------------")
@@ -322,7 +315,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 監査情報(i) & ","
             Next
-            sw.WriteLine("[監査情報評価リスト]" & Smono.ToString)
+            sw.WriteLine("[監査情報評価リスト]" & Smono)
             sw.WriteLine("[監査情報自己評価点]" & 監査情報自己評価点i.ToString)
             '改善改革
             sw.WriteLine("--１０．改善改革--------------------------------------------------------")
@@ -337,7 +330,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 改善改革(i) & ","
             Next
-            sw.WriteLine("[改善改革評価リスト]" & Smono.ToString)
+            sw.WriteLine("[改善改革評価リスト]" & Smono)
             sw.WriteLine("[改善改革自己評価点]" & 改善改革自己評価点i.ToString)
             '内部外部評価
             sw.WriteLine("--１１．内部外部評価--------------------------------------------------------")
@@ -352,7 +345,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 内部外部評価(i) & ","
             Next
-            sw.WriteLine("[内部外部評価リスト]" & Smono.ToString)
+            sw.WriteLine("[内部外部評価リスト]" & Smono)
             sw.WriteLine("[内部外部自己評価点]" & 内部外部自己評価点i.ToString)
             '評価
             sw.WriteLine("--１２．評価--------------------------------------------------------")
@@ -367,7 +360,7 @@ Module Module2
             For i As Integer = 1 To 20
                 Smono = Smono & 評価(i) & ","
             Next
-            sw.WriteLine("[評価リスト]" & Smono.ToString)
+            sw.WriteLine("[評価リスト]" & Smono)
             sw.WriteLine("[自己評価点]" & 自己評価点i.ToString)
             ' The loader matches no tag here, so this line only marks the end for a reader of the
             ' file.
@@ -502,7 +495,7 @@ Module Module2
             ' VB treats "" as equal to Nothing here, so an empty line stops reading just like end
             ' of file. Every line the saver writes begins with a tag or with dashes.
             While str <> Nothing
-                Dim Sl As Integer = str.Length.ToString
+                Dim Sl As Integer = str.Length
                 Dim Ksp As Integer = -1
                 Dim Sspan As String
                 Dim Sdata As String
