@@ -8,13 +8,9 @@ Public Class Form2
         Dim jpCalendar As New Globalization.CultureInfo("ja-JP", True)
         jpCalendar.DateTimeFormat.Calendar = New Globalization.JapaneseCalendar
         '----------------------------------------------
-        Dim lTanto As String
-        Dim cdt As New DateTime()
-        cdt = DateTime.Now
-        '　日付に約物を表示に代入（西暦）
-        lTanto = cdt.ToShortDateString()
+        Dim cdt As DateTime = DateTime.Now
         '　標準用の日付を表示用に代入（和暦）
-        Label3.Text = CDate(lTanto).ToString("ggyy年MM月dd日", jpCalendar) & "　" & cdt.ToShortDateString() & " 　［" & cdt.ToShortTimeString() & "］"
+        Label3.Text = cdt.ToString("ggyy年MM月dd日", jpCalendar) & "　" & cdt.ToShortDateString() & " 　［" & cdt.ToShortTimeString() & "］"
         '----------------------------------------------
         ToolStripStatusLabel1.Text = ""
 
